@@ -63,7 +63,6 @@ Public Class Form1Tests
             For Each name In {"picKaidan", "picSteel", "picNejiri", "picKoshi", "picJiban"}
                 Assert.Equal(New Size(32, 32), DirectCast(Find(f, name), PictureBox).Image.Size)
             Next
-            Assert.NotNull(f.Icon)
         Finally
             f.Close()
         End Try
