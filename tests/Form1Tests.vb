@@ -7,6 +7,7 @@ Imports Xunit
 Public Class Form1Tests
 
     Private Const ThemeKey As String = "Software\Microsoft\Windows\CurrentVersion\Themes\Personalize"
+    Private Const Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
     Private ReadOnly LinkNames As String() = {"lnkKaidan", "lnkSteel", "lnkNejiri", "lnkKoshi", "lnkJiban",
         "lnkDetail1", "lnkDetail2", "lnkDetail3", "lnkDetail4", "lnkDetail5", "lnkClose"}
 
@@ -24,11 +25,10 @@ Public Class Form1Tests
     'ユーザーのクリック(画像はClick、リンクはLinkClicked)
     Private Shared Sub ClickOn(target As Control)
         Dim lnk = TryCast(target, LinkLabel)
-        Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
         If lnk IsNot Nothing Then
-            GetType(LinkLabel).GetMethod("OnLinkClicked", flags).Invoke(lnk, {New LinkLabelLinkClickedEventArgs(lnk.Links(0))})
+            GetType(LinkLabel).GetMethod("OnLinkClicked", Hidden).Invoke(lnk, {New LinkLabelLinkClickedEventArgs(lnk.Links(0))})
         Else
-            GetType(Control).GetMethod("OnClick", flags).Invoke(target, {EventArgs.Empty})
+            GetType(Control).GetMethod("OnClick", Hidden).Invoke(target, {EventArgs.Empty})
         End If
     End Sub
 
@@ -41,7 +41,7 @@ Public Class Form1Tests
                     For Each box As Form In Application.OpenForms
                         If box.Text = "エラー" Then
                             'Mono's message box keeps its text in this field
-                            msg = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
+                            msg = box.GetType().GetField("msgbox_text", Hidden).GetValue(box)
                             box.Close()
                             Exit For
                         End If
@@ -110,7 +110,7 @@ Public Class Form1Tests
         Dim f = OpenForm()
         Try
             'テストの間はテスト用のフォルダをアプリケーションのパスにする
-            GetType(Form1).GetField("strApp", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, dir & "\")
+            GetType(Form1).GetField("strApp", Hidden).SetValue(f, dir & "\")
             Assert.Null(BoxAfterClick(Find(f, "picSteel")))
             Dim waited = 0
             Do Until File.Exists(ran) OrElse waited > 100
