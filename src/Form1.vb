@@ -27,6 +27,9 @@ Public Class Form1
                 lnk.LinkColor = Color.SkyBlue
             Next
         End If
+        If regKey IsNot Nothing Then
+            regKey.Close()
+        End If
     End Sub
 #End Region
 
